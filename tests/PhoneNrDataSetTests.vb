@@ -4,10 +4,14 @@ Public Class PhoneNrDataSetTests
 
     Private Shared Function TwoNumbers() As PhoneNrDataSet
         Dim ds As New PhoneNrDataSet()
-        ds.PhoneNumber.AddPhoneNumberRow("+4915112345678", "Friends", True, False, Sent, "See you at eight", "Anna")
-        ds.PhoneNumber.AddPhoneNumberRow("+4917087654321", "Work", False, True, Sent.AddDays(1), "Meeting moved", "Ben")
+        AddTwoNumbers(ds.PhoneNumber)
         Return ds
     End Function
+
+    Private Shared Sub AddTwoNumbers(table As PhoneNrDataSet.PhoneNumberDataTable)
+        table.AddPhoneNumberRow("+4915112345678", "Friends", True, False, Sent, "See you at eight", "Anna")
+        table.AddPhoneNumberRow("+4917087654321", "Work", False, True, Sent.AddDays(1), "Meeting moved", "Ben")
+    End Sub
 
     Private Shared Sub AssertSameRows(expected As PhoneNrDataSet, actual As PhoneNrDataSet)
         Assert.Equal(expected.PhoneNumber.Count, actual.PhoneNumber.Count)
@@ -133,8 +137,7 @@ Public Class PhoneNrDataSetTests
     <Fact>
     Public Sub RoundTripsTheTableThroughXmlSerializer()
         Dim table As New PhoneNrDataSet.PhoneNumberDataTable()
-        table.AddPhoneNumberRow("+4915112345678", "Friends", True, False, Sent, "See you at eight", "Anna")
-        table.AddPhoneNumberRow("+4917087654321", "Work", False, True, Sent, "Meeting moved", "Ben")
+        AddTwoNumbers(table)
         Dim serializer As New XmlSerializer(GetType(PhoneNrDataSet.PhoneNumberDataTable))
         Dim writer As New StringWriter()
         serializer.Serialize(writer, table)
